@@ -175,10 +175,10 @@ Public Class InteropVideoToolstrip
             End Select
 
         Else
-            ' WM_DESTROY. The control disposes itself when its window is destroyed, and the guard
-            ' stops a second Dispose.
+            ' WM_DESTROY. The control disposes itself when its window is destroyed, but not while
+            ' the window is only being recreated; the guard also stops a second Dispose.
             If m.Msg = 2 Then
-                If Not IsDisposed AndAlso Not Disposing Then
+                If Not IsDisposed AndAlso Not Disposing AndAlso Not RecreatingHandle Then
                     Dispose()
                     GC.Collect()
                 End If
@@ -235,11 +235,10 @@ Public Class InteropVideoToolstrip
             args = New CancelEventArgs
             OnValidating(args)
 
-            ' When Validating is cancelled but no child is active, Validated is still raised.
-            If args.Cancel AndAlso ActiveControl IsNot Nothing Then
+            If args.Cancel Then
                 ' Ensure that the focus gets to a control inside that UserControl
                 ' therefore the entire control is treated as "still in focus"
-                ActiveControl.Focus()
+                If ActiveControl IsNot Nothing Then ActiveControl.Focus()
             Else
                 ' Raise the Validated event as nothing canceled the Validating event
                 OnValidated(e)
@@ -451,9 +450,9 @@ Public Class InteropVideoToolstrip
     Private Sub btnAudioStreams_DropDownItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles cmAudioStream.ItemClicked
         Dim thisMenuItem As ToolStripMenuItem
         ' Every item is cast to ToolStripMenuItem, which holds only while items come from
-        ' AddAudioChannel. Matching is by Name, so duplicate names all end up checked.
+        ' AddAudioChannel. Only the picked item is checked, even when names repeat.
         For Each thisMenuItem In cmAudioStream.Items
-            If thisMenuItem.Name <> e.ClickedItem.Name Then
+            If thisMenuItem IsNot e.ClickedItem Then
                 thisMenuItem.CheckState = CheckState.Unchecked
             Else
                 thisMenuItem.CheckState = CheckState.Checked
@@ -600,7 +599,7 @@ Public Class InteropVideoToolstrip
         'Therefore, we can make use of the simple following if statement:
 
         If (e.X > btnOpen.ButtonBounds.Width) Then
-            Dim drawLocation = New Point(btnOpen.ButtonBounds.X, btnOpen.ButtonBounds.Y)
+            Dim drawLocation = New Point(btnOpen.Bounds.X, btnOpen.Bounds.Y)
             Dim screenLocation = ToolStripMain.PointToScreen(drawLocation)
             ' Shown below the button with a one-pixel overlap, unlike the other drop-downs, which
             ' open upward.

@@ -37,6 +37,9 @@ Public Class ComHostTests
         SendMessage(WM_SETFOCUS)
         Assert.Equal({"Enter", "Enter"}, Raised)
 
+        Form.ShowInTaskbar = False
+        Application.DoEvents()
+        Assert.False(Toolstrip.IsDisposed)
         GetType(Control).GetMethod("DestroyHandle", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Toolstrip, Nothing)
         Application.DoEvents()
         Assert.True(Toolstrip.IsDisposed)
@@ -44,11 +47,22 @@ Public Class ComHostTests
 
     <Fact>
     Public Sub LosingFocusToTheOutsideRaisesLeaveAndValidationButNotInside()
+        Dim cancel As Boolean
         AddHandler Toolstrip.Leave, Sub() Raised.Add("Leave")
-        AddHandler Toolstrip.Validating, Sub() Raised.Add("Validating")
+        AddHandler Toolstrip.Validating, Sub(sender, e)
+                                             Raised.Add("Validating")
+                                             e.Cancel = cancel
+                                         End Sub
         AddHandler Toolstrip.Validated, Sub() Raised.Add("Validated")
         Dim outside As New TextBox, panel As New Panel, inner As New TextBox, other As New TextBox
         Form.Controls.Add(outside)
+        outside.Focus()
+        Application.DoEvents()
+        Raised.Clear()
+        cancel = True
+        Raise(Toolstrip, "OnLostFocus", EventArgs.Empty)
+        Assert.Equal({"Leave", "Validating"}, Raised)
+        cancel = False
         Toolstrip.Controls.Add(panel)
         Toolstrip.Controls.Add(other)
         panel.Controls.Add(inner)

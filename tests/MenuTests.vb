@@ -57,17 +57,17 @@ Public Class MenuTests
 
     <Fact>
     Public Sub PickedAudioStreamIsCheckedAloneAndReported()
-        For Each stream In {"English", "German", "French"}
+        For Each stream In {"English", "German", "English"}
             Toolstrip.AddAudioChannel(stream)
         Next
         Click(Toolstrip.btnAudioStreams)
         Assert.True(Toolstrip.cmAudioStream.Visible)
-        Click(Toolstrip.cmAudioStream.Items("German"))
-        Assert.Equal({"German 1"}, Reported)
-        Assert.Equal({False, True, False}, Toolstrip.cmAudioStream.Items.Cast(Of ToolStripMenuItem).Select(Function(item) item.Checked))
+        Click(Toolstrip.cmAudioStream.Items(2))
+        Assert.Equal({"English 2"}, Reported)
+        Assert.Equal({False, False, True}, Toolstrip.cmAudioStream.Items.Cast(Of ToolStripMenuItem).Select(Function(item) item.Checked))
 
-        Toolstrip.RemoveAudioChannel("English")
-        Assert.Equal({"German", "French"}, Toolstrip.cmAudioStream.Items.Cast(Of ToolStripItem).Select(Function(item) item.Name))
+        Toolstrip.RemoveAudioChannel("German")
+        Assert.Equal({"English", "English"}, Toolstrip.cmAudioStream.Items.Cast(Of ToolStripItem).Select(Function(item) item.Name))
         Toolstrip.ClearAudioChannels()
         Assert.Equal(0, Toolstrip.cmAudioStream.Items.Count)
     End Sub
