@@ -10,9 +10,6 @@ Public Class InteropVideoToolstrip
     'and its COM interfaces. If you change them, existing 
     'clients will no longer be able to access the class.
     Public Const ClassId As String = "47acc9a4-2328-42a9-a0c3-c41f1d6c3fb6"
-    ''' <summary>
-    ''' Changing these GUIDs breaks registered COM clients, as the comment above says.
-    ''' </summary>
     Public Const InterfaceId As String = "f381aab4-f845-42b8-88ca-23817a27a95e"
     Public Const EventsId As String = "8ca8b992-1dc1-47e2-97ac-5a0afc2992ae"
 
@@ -123,7 +120,6 @@ Public Class InteropVideoToolstrip
         Application.EnableVisualStyles()
 
         ToolStripMain.Renderer = New clsMyToolStripRenderer
-        ' This cast requires clsMyToolStripRenderer to derive from ToolStripProfessionalRenderer.
         CType(ToolStripMain.Renderer, ToolStripProfessionalRenderer).RoundedEdges = False
         CType(ToolStripMain.Renderer, clsMyToolStripRenderer).LightColorScheme = False
 
@@ -153,19 +149,17 @@ Public Class InteropVideoToolstrip
 
         Dim WM_SETFOCUS As Integer = 7
         Dim WM_PARENTNOTIFY As Integer = 528
-        Dim wParamInt As Int32
 
         If m.Msg = WM_SETFOCUS Then
             ' The client area of this control receives the focus.
             OnEnter(New EventArgs())
 
         ElseIf m.Msg = WM_PARENTNOTIFY Then
-            wParamInt = m.WParam.ToInt32
             ' This message will occur only if
             ' the UserControl constituent controls
             ' do not have a parent to notify. 
 
-            Select Case wParamInt
+            Select Case m.WParam.ToInt32
                 ' WM_LBUTTONDOWN and WM_RBUTTONDOWN reported through WM_PARENTNOTIFY. A click on a
                 ' child raises Enter when focus is not already inside.
                 Case &H201, &H204
